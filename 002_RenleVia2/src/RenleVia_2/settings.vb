@@ -1,0 +1,46 @@
+Namespace RenleVia_2
+Public Class settings
+
+    Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The check box starts checked in the designer, so only the False case needs setting here. The
+    ''' stored alert name replaces the designer's default text.
+    ''' </summary>
+    Private Sub settings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Settings.hidextra = False Then
+            KryptonCheckBox1.Checked = False
+        End If
+        KryptonComboBox1.Text = My.Settings.alert
+    End Sub
+
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        If KryptonCheckBox1.Checked = True Then
+            My.Settings.hidextra = True
+        Else
+            My.Settings.hidextra = False
+        End If
+        My.Settings.alert = KryptonComboBox1.Text
+        Me.Close()
+    End Sub
+
+    Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
+        Dim player As New System.Media.SoundPlayer
+        ' Matching is exact and case-sensitive, so these names must stay in step with the combo
+        ' box items.
+        If KryptonComboBox1.Text = "Horn" Then
+            player.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\horn.wav"
+        ElseIf KryptonComboBox1.Text = "Morning" Then
+            player.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\morning.wav"
+        ElseIf KryptonComboBox1.Text = "Tinkle" Then
+            player.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\tinkle.wav"
+        End If
+        ' Paths are relative to the current directory, not necessarily the executable's folder.
+        player.Load()
+        player.Play()
+
+    End Sub
+End Class
+End Namespace
