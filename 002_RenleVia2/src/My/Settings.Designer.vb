@@ -200,6 +200,31 @@ Namespace My
                 Me("firstStart") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("00:00:00")>  _
+        Public Property saved() As Global.System.TimeSpan
+            Get
+                Return CType(Me("saved"),Global.System.TimeSpan)
+            End Get
+            Set
+                Me("saved") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instan"& _ 
+            "ce"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")>  _
+        Public Property log() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("log"),Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set
+                Me("log") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

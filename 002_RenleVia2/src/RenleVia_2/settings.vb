@@ -10,19 +10,19 @@ Public Class settings
     ''' stored alert name replaces the designer's default text.
     ''' </summary>
     Private Sub settings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If My.Settings.hidextra = False Then
+        If My.Settings.hideExtra = False Then
             KryptonCheckBox1.Checked = False
         End If
-        KryptonComboBox1.Text = My.Settings.alert
+        KryptonComboBox1.Text = My.Settings.alertName
     End Sub
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         If KryptonCheckBox1.Checked = True Then
-            My.Settings.hidextra = True
+            My.Settings.hideExtra = True
         Else
-            My.Settings.hidextra = False
+            My.Settings.hideExtra = False
         End If
-        My.Settings.alert = KryptonComboBox1.Text
+        My.Settings.alertName = KryptonComboBox1.Text
         Me.Close()
     End Sub
 

@@ -26,7 +26,7 @@ Public Class timer
         ' started at 10:00:00 and paused from 10:00:30 to 10:00:50, at 10:00:55 this gives
         ' 00:00:35.
         elapsed = Date.Now() - start - elapsed2
-        If My.Settings.hidextra = True Then
+        If My.Settings.hideExtra = True Then
             ' The cut position comes from the label's current text, so it only works while that
             ' text has its dot in the same place. "00:01:23.4567890" becomes "00:01:23.4".
             Label1.Text = elapsed.ToString().Substring(0, Label1.Text.IndexOf(".") + 2)
@@ -44,12 +44,12 @@ Public Class timer
         If KryptonCheckBox1.Checked = True And elapsed > TimeSpan.Parse(KryptonTextBox2.Text) Then
             Timer1.Stop()
             Dim beepSoundPlayer As New Media.SoundPlayer
-            If My.Settings.alert = "Horn" Then
+            If My.Settings.alertName = "Horn" Then
                 ' Sound files are looked up relative to the process's current directory.
                 beepSoundPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\horn.wav"
-            ElseIf My.Settings.alert = "Morning" Then
+            ElseIf My.Settings.alertName = "Morning" Then
                 beepSoundPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\morning.wav"
-            ElseIf My.Settings.alert = "Tinkle" Then
+            ElseIf My.Settings.alertName = "Tinkle" Then
                 beepSoundPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\tinkle.wav"
             End If
             beepSoundPlayer.Load()
@@ -80,7 +80,7 @@ Public Class timer
         elapsed2 = Nothing
         Label1.Text = "00:00:00.00000"
         haspaused = "f"
-        If My.Settings.hidextra = True Then
+        If My.Settings.hideExtra = True Then
             Label1.Text = "00:00:00.0"
             Label1.Left = (Me.ClientSize.Width / 2 - Label1.Width / 2)
         End If
