@@ -1,0 +1,74 @@
+Public Class StartTests
+
+    <Fact>
+    Sub ShowsTheSplashThenTheStopwatchWindow()
+        Dim seen As New List(Of String)
+        Dim ended = Launch(
+            Sub()
+                AddHandler Global.My.MyProject.Forms.splash.Shown, Sub() seen.Add("splash")
+                AddHandler Global.My.MyProject.Forms.stopwatch.Shown, Sub() seen.Add("stopwatch")
+            End Sub,
+            Function()
+                Dim main = Visible(Of RenleVia.stopwatch)()
+                If main Is Nothing Then Return False
+                main.Close()
+                Return True
+            End Function)
+        Assert.True(ended)
+        Assert.Equal({"splash", "stopwatch"}, seen)
+    End Sub
+
+    <Fact>
+    Sub SwitchesToTheCountdownWindowAndBackWhileTheProgramRuns()
+        Dim steps As New List(Of String)
+        Dim ended = Launch(
+            Sub()
+            End Sub,
+            Function()
+                Dim main = Visible(Of RenleVia.stopwatch)()
+                Dim other = Visible(Of RenleVia.countdown)()
+                If steps.Count = 0 And main IsNot Nothing Then
+                    main.Location = New Drawing.Point(40, 30)
+                    main.KryptonButton10.PerformClick()
+                    steps.Add("stopwatch closed: " & main.IsDisposed)
+                ElseIf steps.Count = 1 And other IsNot Nothing Then
+                    steps.Add("countdown at " & other.Location.ToString())
+                    other.KryptonButton10.PerformClick()
+                ElseIf steps.Count = 2 And main IsNot Nothing Then
+                    steps.Add("stopwatch at " & main.Location.ToString())
+                    main.Close()
+                    Return True
+                End If
+                Return False
+            End Function)
+        Assert.True(ended)
+        Assert.Equal({"stopwatch closed: True", "countdown at {X=40,Y=30}", "stopwatch at {X=40,Y=30}"}, steps)
+    End Sub
+End Class
+
+Public Class WindowTests
+
+    <Fact>
+    Sub EveryWindowOpens()
+        Run(Sub()
+                Dim forms = Global.My.MyProject.Forms
+                forms.stopwatch.Show()
+                forms.stopwatch.KryptonButton5.PerformClick()
+                forms.stopwatch.KryptonListBox1.SelectedIndex = 0
+                forms.RenameStopwatch.Show()
+                forms.countdown.Show()
+                forms.countdown.KryptonButton5.PerformClick()
+                forms.countdown.KryptonListBox1.SelectedIndex = 0
+                forms.renameCountdown.Show()
+                forms.RenleVia_settings.Show()
+                forms.RenleVia_2_settings.Show()
+                forms.Form1.Show()
+                forms.Form1.KryptonNavigator1.SelectedIndex = 1
+                forms.Form2.Show()
+                forms.timer.Show()
+                Pump(300)
+                Assert.Equal(9, Shown().Count)
+                Assert.Equal("Log " & Global.My.Settings.logID, forms.RenameStopwatch.TextBox1.Text)
+            End Sub)
+    End Sub
+End Class
