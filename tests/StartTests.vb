@@ -5,8 +5,8 @@ Public Class StartTests
         Dim seen As New List(Of String)
         Dim ended = Launch(
             Sub()
-                AddHandler Global.My.MyProject.Forms.splash.Shown, Sub() seen.Add("splash")
-                AddHandler Global.My.MyProject.Forms.stopwatch.Shown, Sub() seen.Add("stopwatch")
+                AddHandler Forms.splash.Shown, Sub() seen.Add("splash")
+                AddHandler Forms.stopwatch.Shown, Sub() seen.Add("stopwatch")
             End Sub,
             Function()
                 Dim main = Visible(Of RenleVia.stopwatch)()
@@ -51,24 +51,23 @@ Public Class WindowTests
     <Fact>
     Sub EveryWindowOpens()
         Run(Sub()
-                Dim forms = Global.My.MyProject.Forms
-                forms.stopwatch.Show()
-                forms.stopwatch.KryptonButton5.PerformClick()
-                forms.stopwatch.KryptonListBox1.SelectedIndex = 0
-                forms.RenameStopwatch.Show()
-                forms.countdown.Show()
-                forms.countdown.KryptonButton5.PerformClick()
-                forms.countdown.KryptonListBox1.SelectedIndex = 0
-                forms.renameCountdown.Show()
-                forms.RenleVia_settings.Show()
-                forms.RenleVia_2_settings.Show()
-                forms.Form1.Show()
-                forms.Form1.KryptonNavigator1.SelectedIndex = 1
-                forms.Form2.Show()
-                forms.timer.Show()
+                Forms.stopwatch.Show()
+                Forms.stopwatch.KryptonButton5.PerformClick()
+                Forms.stopwatch.KryptonListBox1.SelectedIndex = 0
+                Forms.RenameStopwatch.Show()
+                Forms.countdown.Show()
+                Forms.countdown.KryptonButton5.PerformClick()
+                Forms.countdown.KryptonListBox1.SelectedIndex = 0
+                Forms.renameCountdown.Show()
+                Forms.RenleVia_settings.Show()
+                Forms.RenleVia_2_settings.Show()
+                Forms.Form1.Show()
+                Forms.Form1.KryptonNavigator1.SelectedIndex = 1
+                Forms.Form2.Show()
+                Forms.timer.Show()
                 Pump(300)
                 Assert.Equal(9, Shown().Count)
-                Assert.Equal("Log " & Global.My.Settings.logID, forms.RenameStopwatch.TextBox1.Text)
+                Assert.Equal("Log " & Global.My.Settings.logID, Forms.RenameStopwatch.TextBox1.Text)
             End Sub)
     End Sub
 End Class

@@ -8,12 +8,63 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
 
+    ''' <summary>The version file that the update server stand-in serves to the program; 5.0 is no
+    ''' newer than the program.</summary>
+    Friend ReadOnly VersionFile As String = IO.Path.GetTempFileName()
+
+    Sub New()
+        IO.File.WriteAllText(VersionFile, "5.0")
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim server As New Thread(Sub() UpdateServer.Main({VersionFile, port.ToString()})) With {.IsBackground = True}
+        server.Start()
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
+    End Sub
+
+    ''' <summary>The program's default form instances on this thread.</summary>
+    ReadOnly Property Forms As Global.My.MyProject.MyForms
+        Get
+            Return Global.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Shows the form and lets its Load and Shown run.</summary>
+    Function Opened(Of T As Form)(form As T) As T
+        form.Show()
+        Pump(100)
+        Return form
+    End Function
+
+    ''' <summary>Raises a control's event, such as OnClick or OnKeyDown, as a user's click or key does.</summary>
+    Sub Raise(control As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Closes the next message box with this caption when it shows; the function returned
+    ''' tells whether one did.</summary>
+    Function Dismiss(caption As String) As Func(Of Boolean)
+        Dim seen = False
+        Dim ticker As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler ticker.Tick,
+            Sub()
+                Dim box = Shown().FirstOrDefault(Function(f) f.Text = caption)
+                If box Is Nothing Then Return
+                seen = True
+                ticker.Stop()
+                box.Close()
+            End Sub
+        ticker.Start()
+        Return Function() seen
+    End Function
+
     Sub Run(test As Action)
         Dim failure As Exception = Nothing
         Dim thread As New Thread(
             Sub()
                 Try
-                    Global.My.Settings.Reset()
+                    ResetSettings()
                     test()
                 Catch ex As Exception
                     failure = ex
@@ -27,6 +78,13 @@ Friend Module Ui
         thread.Start()
         thread.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Sets every setting back to its default and saves it. Mono's Reset resets only the
+    ''' values that have been read, so they are read first.</summary>
+    Sub ResetSettings()
+        Dim read = Global.My.Settings.logID
+        Global.My.Settings.Reset()
     End Sub
 
     ''' <summary>Lets the thread's messages and timers run for the given time.</summary>
@@ -45,7 +103,7 @@ Friend Module Ui
         Dim done As Boolean = False
         Dim thread As New Thread(
             Sub()
-                Global.My.Settings.Reset()
+                ResetSettings()
                 prepare()
                 Dim ticker As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler ticker.Tick, Sub() If watch() Then ticker.Stop() : done = True

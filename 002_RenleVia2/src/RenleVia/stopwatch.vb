@@ -284,7 +284,8 @@ Public Class stopwatch
     End Sub
 
     Private Sub LogTimeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogTimeToolStripMenuItem.Click
-        KryptonListBox1.Items.Add(Label1.Text)
+        My.Settings.logID += 1
+        KryptonListBox1.Items.Add("Log " + My.Settings.logID.ToString + " | " + Label1.Text)
         Me.MinimumSize = New Size(0, 0)
         Me.MaximumSize = New Size(0, 0)
         Me.Width = 650

@@ -1,0 +1,255 @@
+''' <summary>The stopwatch window (RenleVia.stopwatch), the program's main window.</summary>
+Public Class StopwatchTests
+
+    Private Shared Function Time(form As RenleVia.stopwatch) As TimeSpan
+        Return TimeSpan.Parse(form.Label1.Text)
+    End Function
+
+    Private Shared Function Entries(form As RenleVia.stopwatch) As String()
+        Return form.KryptonListBox1.Items.Cast(Of String).ToArray()
+    End Function
+
+    <Fact>
+    Sub StartsFromStartAtPausesAndResumesWithoutThePause()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonTextBox1.Text = "5:30"
+                form.KryptonButton9.PerformClick()
+                Pump(300)
+                Assert.Equal("Pause", form.KryptonButton9.Text)
+                Assert.InRange(Time(form), TimeSpan.Parse("00:05:30.1"), TimeSpan.Parse("00:05:31"))
+                Assert.Equal(form.Label1.Text, form.Text)
+                form.KryptonButton9.PerformClick()
+                Assert.Equal("Resume", form.KryptonButton9.Text)
+                Dim paused = Time(form)
+                Pump(1000)
+                Assert.Equal(paused, Time(form))
+                form.KryptonButton9.PerformClick()
+                Pump(300)
+                Assert.InRange(Time(form), paused.Add(TimeSpan.FromSeconds(0.1)), paused.Add(TimeSpan.FromSeconds(0.8)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub ReadsTheFlexibleSyntaxOfStartAt()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                For Each entry In {"1.5|00:00:01.5", "|00:00:00", "1:02:03|01:02:03"}
+                    Dim parts = entry.Split("|"c)
+                    form.KryptonButton2.PerformClick()
+                    form.KryptonTextBox1.Text = parts(0)
+                    form.KryptonButton9.PerformClick()
+                    Pump(50)
+                    Assert.InRange(Time(form), TimeSpan.Parse(parts(1)), TimeSpan.Parse(parts(1)).Add(TimeSpan.FromSeconds(0.5)))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub AMistakeInStartAtOrAlertAtShowsInvalidFormatAndStartsNothing()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                For Each box In {form.KryptonTextBox1, form.KryptonTextBox2}
+                    box.Text = "abc"
+                    Dim shown = Dismiss("Invalid Format")
+                    form.KryptonButton9.PerformClick()
+                    Assert.True(shown())
+                    Assert.False(form.Timer1.Enabled)
+                    Assert.Equal("Start", form.KryptonButton9.Text)
+                    box.Text = "1:00"
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub ResetStopsAndShowsTheStartAtText()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonTextBox1.Text = "1:00"
+                form.KryptonButton9.PerformClick()
+                Pump(200)
+                form.KryptonButton2.PerformClick()
+                Pump(100)
+                Assert.False(form.Timer1.Enabled)
+                Assert.Equal("1:00", form.Label1.Text)
+                Assert.Equal("Start", form.KryptonButton9.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheAlertFiresOncePassingItsTimeAndStopsUnlessKeepCountingIsSet()
+        Run(Sub()
+                Global.My.Settings.alertName = "Horn"
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonTextBox2.Text = "0.3"
+                form.KryptonCheckBox1.Checked = True
+                form.KryptonButton9.PerformClick()
+                Pump(800)
+                Assert.True(form.hasAlerted)
+                Assert.False(form.Timer1.Enabled)
+                Assert.Equal("Start", form.KryptonButton9.Text)
+                Assert.InRange(Time(form), TimeSpan.FromSeconds(0.3), TimeSpan.FromSeconds(0.6))
+
+                Global.My.Settings.keepCounting = True
+                form.KryptonButton2.PerformClick()
+                form.KryptonButton9.PerformClick()
+                Pump(800)
+                Assert.True(form.hasAlerted)
+                Assert.True(form.Timer1.Enabled)
+                Assert.Equal("Pause", form.KryptonButton9.Text)
+
+                form.KryptonButton2.PerformClick()
+                form.KryptonTextBox1.Text = "10"
+                form.KryptonButton9.PerformClick()
+                Pump(100)
+                Assert.False(form.KryptonCheckBox1.Checked)
+                Assert.False(form.hasAlerted)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub LogTimeAddsNumberedEntriesAndShowLogTogglesTheLog()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                Dim id = Global.My.Settings.logID
+                form.KryptonButton5.PerformClick()
+                form.KryptonButton5.PerformClick()
+                Assert.Equal({"Log " & id + 1 & " | 00:00:00.0", "Log " & id + 2 & " | 00:00:00.0"}, Entries(form))
+                Assert.Equal(650, form.Width)
+                Assert.Equal("Hide Log", form.KryptonButton4.Text)
+                form.KryptonButton4.PerformClick()
+                Assert.Equal(397, form.Width)
+                Assert.Equal("Show Log", form.KryptonButton4.Text)
+                form.KryptonButton4.PerformClick()
+                Assert.Equal(650, form.Width)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub StartAtSelectedRestartsFromTheEntrysTimeByButtonAndMenu()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonListBox1.Items.AddRange({"Log 1 | 00:01:00.0", "Log 2 | 00:02:00.0"})
+                form.KryptonListBox1.SetSelected(1, True)
+                form.KryptonButton6.PerformClick()
+                Pump(200)
+                Assert.InRange(Time(form), TimeSpan.FromMinutes(2), TimeSpan.Parse("00:02:01"))
+                form.KryptonListBox1.ClearSelected()
+                form.KryptonListBox1.SetSelected(0, True)
+                form.StartAtSelectedToolStripMenuItem.PerformClick()
+                Pump(200)
+                Assert.InRange(Time(form), TimeSpan.FromMinutes(1), TimeSpan.Parse("00:01:01"))
+                form.KryptonListBox1.SetSelected(1, True)
+                Assert.False(form.KryptonButton6.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub DeleteSelectedRemovesEntriesByButtonKeyAndMenuAndCtrlASelectsAll()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonListBox1.Items.AddRange({"Log 1 | 00:00:01.0", "Log 2 | 00:00:02.0", "Log 3 | 00:00:03.0", "Log 4 | 00:00:04.0"})
+                form.KryptonListBox1.SetSelected(0, True)
+                form.KryptonButton7.PerformClick()
+                form.KryptonListBox1.SetSelected(0, True)
+                Raise(form.KryptonListBox1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                form.KryptonListBox1.SetSelected(0, True)
+                form.DeleteToolStripMenuItem.PerformClick()
+                Assert.Equal({"Log 4 | 00:00:04.0"}, Entries(form))
+                form.KryptonListBox1.Items.Add("Log 5 | 00:00:05.0")
+                Raise(form.KryptonListBox1, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.A))
+                Assert.Equal(2, form.KryptonListBox1.SelectedItems.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub RenameReplacesTheEntrysNameByOkOrEnterAndCancelOrEscapeLeaveIt()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonListBox1.Items.Add("Log 1 | 00:00:05.0")
+                Dim rename = Function(action As Action(Of RenleVia.RenameStopwatch)) As String
+                                 form.KryptonListBox1.SetSelected(0, True)
+                                 form.RenameToolStripMenuItem.PerformClick()
+                                 Dim dialog = Opened(Forms.RenameStopwatch)
+                                 Dim shownName = dialog.TextBox1.Text
+                                 dialog.TextBox1.Text = "Lap"
+                                 action(dialog)
+                                 Assert.True(dialog.IsDisposed)
+                                 Return shownName & " > " & Entries(form).Single()
+                             End Function
+                Assert.Equal("Log 1 > Log 1 | 00:00:05.0", rename(Sub(d) d.KryptonButton2.PerformClick()))
+                Assert.Equal("Log 1 > Log 1 | 00:00:05.0", rename(Sub(d) Raise(d.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Escape))))
+                Assert.Equal("Log 1 > Lap | 00:00:05.0", rename(Sub(d) d.KryptonButton1.PerformClick()))
+                Assert.Equal("Lap > Lap | 00:00:05.0", rename(Sub(d) Raise(d.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheLogIsBackAfterTheWindowIsClosedAndOpenedAgain()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonListBox1.Items.Add("Lap | 00:00:05.0")
+                form.Close()
+                Global.My.Settings.Save()
+                Global.My.Settings.Reload()
+                Assert.Equal({"Lap | 00:00:05.0"}, Entries(Opened(Forms.stopwatch)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub AClickOnTheTimeCopiesIt()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                form.KryptonTextBox1.Text = "1:02:03"
+                Raise(form.Label1, "OnClick", EventArgs.Empty)
+                Assert.Equal("1:02:03", Clipboard.GetText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheTrayMenuOpensStartsPausesLogsAndResets()
+        Run(Sub()
+                Dim form = Opened(Forms.stopwatch)
+                Assert.Same(form.ContextMenuStrip1, form.NotifyIcon1.ContextMenuStrip)
+                form.WindowState = FormWindowState.Minimized
+                form.OpenToolStripMenuItem.PerformClick()
+                Assert.Equal(FormWindowState.Normal, form.WindowState)
+                form.StartTimingToolStripMenuItem.PerformClick()
+                Pump(200)
+                Assert.True(form.Timer1.Enabled)
+                form.PauseTimingToolStripMenuItem.PerformClick()
+                Assert.Equal("Resume", form.KryptonButton9.Text)
+                form.LogTimeToolStripMenuItem.PerformClick()
+                Assert.Equal("Log " & Global.My.Settings.logID & " | " & form.Label1.Text, Entries(form).Single())
+                form.ResetTimingToolStripMenuItem.PerformClick()
+                Assert.False(form.Timer1.Enabled)
+                Assert.Equal("Start", form.KryptonButton9.Text)
+                Assert.Equal("00:00:00.0", form.Label1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub ANewerVersionOnTheUpdateServerIsAnnouncedAtTheFirstStart()
+        Dim announced = False
+        Dim watch = Function()
+                        Dim box = Shown().FirstOrDefault(Function(f) f.Text = "New Version Available")
+                        If box IsNot Nothing Then
+                            If Not announced Then box.BeginInvoke(New MethodInvoker(AddressOf box.Close))
+                            announced = True
+                            Return False
+                        End If
+                        Dim main = Visible(Of RenleVia.stopwatch)()
+                        If main Is Nothing Or Not announced Then Return False
+                        main.Close()
+                        Return True
+                    End Function
+        Try
+            IO.File.WriteAllText(VersionFile, "5.1")
+            Assert.True(Launch(Sub()
+                               End Sub, watch))
+            Assert.True(Global.My.Settings.updateCheck)
+        Finally
+            IO.File.WriteAllText(VersionFile, "5.0")
+        End Try
+    End Sub
+End Class
