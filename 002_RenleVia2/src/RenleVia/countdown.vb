@@ -98,6 +98,7 @@ Public Class countdown
             ' This relies on the "Log N | time" text built by KryptonButton5_Click.
             Dim tempStr As String = KryptonListBox1.SelectedItem.Split("| ")(1).ToString
             KryptonTextBox1.Text = tempStr
+            countDownFrom = TimeSpan.Parse(tempStr)
             startTime = DateTime.Now
             Timer1.Start()
             KryptonButton9.Text = "Pause"
@@ -154,7 +155,8 @@ Public Class countdown
     End Sub
 
     Private Sub StartTimingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartTimingToolStripMenuItem.Click
-        start()
+        ' A new count reads the typed time as the Start button does; a paused one resumes.
+        If KryptonButton9.Text = "Start" Then KryptonButton9_Click_1(sender, e) Else start()
         Me.WindowState = FormWindowState.Normal
     End Sub
 
@@ -169,9 +171,7 @@ Public Class countdown
     End Sub
 
     Private Sub LogTimeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogTimeToolStripMenuItem.Click
-        KryptonListBox1.Items.Add(Label1.Text)
-        Me.Width = 650
-        KryptonButton4.Text = "Hide Log"
+        KryptonButton5_Click(sender, e)
         Me.WindowState = FormWindowState.Normal
     End Sub
 
@@ -184,6 +184,7 @@ Public Class countdown
         If Not KryptonListBox1.SelectedItem = "" Then
             Dim tempStr As String = KryptonListBox1.SelectedItem.Split("| ")(1).ToString
             KryptonTextBox1.Text = tempStr
+            countDownFrom = TimeSpan.Parse(tempStr)
 
             ' This starts only when the display still shows the entered value or the timer is
             ' paused.
@@ -289,9 +290,9 @@ Public Class countdown
                 Text = Label1.Text
                 NotifyIcon1.Text = elapsedTime.ToString & " - E-Tech Timer"
             End If
-            ' Zero is detected only by these exact strings. With keepCounting set, Timer1 keeps
-            ' running past zero.
-            If Label1.Text = "00:00:00.00000" Or Label1.Text = "00:00:00.0" Then
+            ' Zero is detected in the last tenth of a second before it, in either display. With
+            ' keepCounting set, Timer1 keeps running past zero.
+            If Label1.Text.StartsWith("00:00:00.0") Then
                 If My.Settings.keepCounting = False Then
                     Timer1.Stop()
                 End If
