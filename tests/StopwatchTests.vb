@@ -230,24 +230,16 @@ Public Class StopwatchTests
 
     <Fact>
     Sub ANewerVersionOnTheUpdateServerIsAnnouncedAtTheFirstStart()
-        Dim announced = False
-        Dim watch = Function()
-                        Dim box = Shown().FirstOrDefault(Function(f) f.Text = "New Version Available")
-                        If box IsNot Nothing Then
-                            If Not announced Then box.BeginInvoke(New MethodInvoker(AddressOf box.Close))
-                            announced = True
-                            Return False
-                        End If
-                        Dim main = Visible(Of RenleVia.stopwatch)()
-                        If main Is Nothing Or Not announced Then Return False
-                        main.Close()
-                        Return True
-                    End Function
         Try
             IO.File.WriteAllText(VersionFile, "5.1")
-            Assert.True(Launch(Sub()
-                               End Sub, watch))
-            Assert.True(Global.My.Settings.updateCheck)
+            Run(Sub()
+                    Global.My.Settings.updateCheck = False
+                    Dim announced = Dismiss("New Version Available")
+                    Opened(Forms.stopwatch)
+                    Pump(2000)
+                    Assert.True(announced())
+                    Assert.True(Global.My.Settings.updateCheck)
+                End Sub)
         Finally
             IO.File.WriteAllText(VersionFile, "5.0")
         End Try

@@ -21,6 +21,11 @@ Friend Module Ui
         Dim server As New Thread(Sub() UpdateServer.Main({VersionFile, port.ToString()})) With {.IsBackground = True}
         server.Start()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
+        ' This machine has no sound card, and Mono's player then holds a pool thread for each sound,
+        ' until the update check finds none. A null sound device, as the host's state, plays them to nowhere.
+        Dim sound = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(sound, "pcm.!default { type null }")
+        Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", sound)
     End Sub
 
     ''' <summary>The program's default form instances on this thread.</summary>
@@ -42,21 +47,24 @@ Friend Module Ui
         GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {e})
     End Sub
 
-    ''' <summary>Closes the next message box with this caption when it shows; the function returned
-    ''' tells whether one did.</summary>
+    ''' <summary>Closes the next message box with this caption, on whatever thread it shows; the
+    ''' function returned tells whether one did.</summary>
     Function Dismiss(caption As String) As Func(Of Boolean)
-        Dim seen = False
+        Dim box As Form = Nothing
         Dim ticker As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler ticker.Tick,
             Sub()
-                Dim box = Shown().FirstOrDefault(Function(f) f.Text = caption)
+                If box Is Nothing Then box = Shown().FirstOrDefault(Function(f) f.Text = caption)
                 If box Is Nothing Then Return
-                seen = True
-                ticker.Stop()
-                box.Close()
+                If box.IsDisposed Or Not box.Visible Then
+                    ticker.Stop()
+                ElseIf box.IsHandleCreated Then
+                    ' Asked of the box's own thread, and again until it closes: one asked too early is lost.
+                    box.BeginInvoke(New MethodInvoker(AddressOf box.Close))
+                End If
             End Sub
         ticker.Start()
-        Return Function() seen
+        Return Function() box IsNot Nothing
     End Function
 
     Sub Run(test As Action)
@@ -80,11 +88,13 @@ Friend Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>Sets every setting back to its default and saves it. Mono's Reset resets only the
-    ''' values that have been read, so they are read first.</summary>
+    ''' <summary>Sets every setting back to its default, but for the update check, which only the
+    ''' test of it makes. Mono's Reset resets only the values that have been read, so they are read
+    ''' first.</summary>
     Sub ResetSettings()
         Dim read = Global.My.Settings.logID
         Global.My.Settings.Reset()
+        Global.My.Settings.updateCheck = True
     End Sub
 
     ''' <summary>Lets the thread's messages and timers run for the given time.</summary>
