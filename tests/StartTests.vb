@@ -5,7 +5,8 @@ Public Class StartTests
         Dim seen As New List(Of String)
         Dim ended = Launch(
             Sub()
-                AddHandler Forms.splash.Shown, Sub() seen.Add("splash")
+                Dim splash = Forms.splash
+                AddHandler splash.Shown, Sub() seen.Add("splash with image: " & (splash.MainLayoutPanel.BackgroundImage IsNot Nothing))
                 AddHandler Forms.stopwatch.Shown, Sub() seen.Add("stopwatch")
             End Sub,
             Function()
@@ -15,7 +16,7 @@ Public Class StartTests
                 Return True
             End Function)
         Assert.True(ended)
-        Assert.Equal({"splash", "stopwatch"}, seen)
+        Assert.Equal({"splash with image: True", "stopwatch"}, seen)
     End Sub
 
     <Fact>

@@ -74,6 +74,7 @@ Public Class Form1
         ' The saved value keeps its minus sign, so it adds onto the running total the same way as
         ' a pause.
         oldTime = TimeSpan.Parse(My.Settings.saved.ToString)
+        startTime = Date.Now
         paused = "t"
         Timer1.Enabled = True
 

@@ -20,8 +20,9 @@ Public Class Form2
         'sets up the time properly
         Form1.elapsedTime = Form1.none
         Form1.startTime = DateTime.Now
+        ' The log holds the shown time, without the minus sign of Form1's spans, so it is negated.
         ' Throws if the saved text is not a valid TimeSpan.
-        Form1.oldTime = TimeSpan.Parse(KryptonListBox1.SelectedItem.ToString)
+        Form1.oldTime = -TimeSpan.Parse(KryptonListBox1.SelectedItem.ToString)
         Form1.paused = "t"
         Me.Close()
         ' Turning the timer off then on restarts its interval, so timing resumes even if it was

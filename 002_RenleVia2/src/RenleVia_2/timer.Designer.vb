@@ -243,6 +243,7 @@ Partial Class timer
         Me.NotifyIcon1.BalloonTipIcon = System.Windows.Forms.ToolTipIcon.Info
         Me.NotifyIcon1.BalloonTipText = "CylaTo Timer: Your specified time has been reached."
         Me.NotifyIcon1.BalloonTipTitle = "Time's up!"
+        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.NotifyIcon1.Icon = CType(resources.GetObject("NotifyIcon1.Icon"), System.Drawing.Icon)
         Me.NotifyIcon1.Text = "CylaTo Timer"
         Me.NotifyIcon1.Visible = True

@@ -134,7 +134,7 @@ Public Class timer
         End If
     End Sub
 
-    Private Sub KryptonButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton5.Click
+    Private Sub KryptonButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton5.Click, LogTimeToolStripMenuItem.Click
         KryptonListBox1.Items.Add(Label1.Text)
         Me.Width = 650
     End Sub
