@@ -30,14 +30,11 @@ Public Class CountdownTests
                 Assert.Equal("Pause", form.KryptonButton9.Text)
                 Assert.InRange(Time(form), TimeSpan.Parse("00:05:29"), TimeSpan.Parse("00:05:29.9"))
                 Assert.Equal(form.Label1.Text, form.Text)
-                form.KryptonButton9.PerformClick()
-                Assert.Equal("Resume", form.KryptonButton9.Text)
-                Dim paused = Time(form)
-                Pump(1000)
-                Assert.Equal(paused, Time(form))
-                form.KryptonButton9.PerformClick()
-                Pump(300)
-                Assert.InRange(Time(form), paused.Subtract(TimeSpan.FromSeconds(0.8)), paused.Subtract(TimeSpan.FromSeconds(0.1)))
+                PausesAndGoesOn(Function() Time(form), Sub() form.KryptonButton9.PerformClick(),
+                                Sub()
+                                    Assert.Equal("Resume", form.KryptonButton9.Text)
+                                    form.KryptonButton9.PerformClick()
+                                End Sub, -1)
                 form.KryptonButton2.PerformClick()
                 Pump(100)
                 Assert.Equal("5:30", form.Label1.Text)
@@ -123,18 +120,7 @@ Public Class CountdownTests
     Sub DeleteSelectedRemovesEntriesByButtonKeyAndMenuAndCtrlASelectsAll()
         Run(Sub()
                 Dim form = Opened(Forms.countdown)
-                form.KryptonListBox1.Items.AddRange({"Log 1 | 00:00:01.0", "Log 2 | 00:00:02.0", "Log 3 | 00:00:03.0", "Log 4 | 00:00:04.0"})
-                form.KryptonListBox1.SetSelected(0, True)
-                form.KryptonButton7.PerformClick()
-                form.KryptonListBox1.SetSelected(0, True)
-                Raise(form.KryptonListBox1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
-                form.KryptonListBox1.SetSelected(0, True)
-                form.DeleteToolStripMenuItem.PerformClick()
-                Assert.Equal({"Log 4 | 00:00:04.0"}, Entries(form))
-                form.KryptonListBox1.Items.Add("Log 5 | 00:00:05.0")
-                Raise(form.KryptonListBox1, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.A))
-                Assert.Equal(2, form.KryptonListBox1.SelectedItems.Count)
-                Assert.False(form.KryptonButton6.Enabled)
+                DeletesSelectedAndSelectsAll(form.KryptonListBox1, form.KryptonButton7, form.DeleteToolStripMenuItem, form.KryptonButton6)
             End Sub)
     End Sub
 
@@ -142,21 +128,7 @@ Public Class CountdownTests
     Sub RenameReplacesTheEntrysNameByOkOrEnterAndCancelOrEscapeLeaveIt()
         Run(Sub()
                 Dim form = Opened(Forms.countdown)
-                form.KryptonListBox1.Items.Add("Log 1 | 00:00:05.0")
-                Dim rename = Function(action As Action(Of RenleVia.renameCountdown)) As String
-                                 form.KryptonListBox1.SetSelected(0, True)
-                                 form.RenameToolStripMenuItem.PerformClick()
-                                 Dim dialog = Opened(Forms.renameCountdown)
-                                 Dim shownName = dialog.TextBox1.Text
-                                 dialog.TextBox1.Text = "Egg"
-                                 action(dialog)
-                                 Assert.True(dialog.IsDisposed)
-                                 Return shownName & " > " & Entries(form).Single()
-                             End Function
-                Assert.Equal("Log 1 > Log 1 | 00:00:05.0", rename(Sub(d) d.KryptonButton2.PerformClick()))
-                Assert.Equal("Log 1 > Log 1 | 00:00:05.0", rename(Sub(d) Raise(d.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Escape))))
-                Assert.Equal("Log 1 > Egg | 00:00:05.0", rename(Sub(d) d.KryptonButton1.PerformClick()))
-                Assert.Equal("Egg > Egg | 00:00:05.0", rename(Sub(d) Raise(d.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))))
+                RenamesByOkOrEnterAndCancelOrEscapeLeaveIt(form.KryptonListBox1, form.RenameToolStripMenuItem, Function() Forms.renameCountdown)
             End Sub)
     End Sub
 
