@@ -68,6 +68,31 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub TheProgramsSaveWritesEverySettingAndBothLogsToTheFile()
+        Run(Sub()
+                ' Mono's provider keeps the file in a folder of its own naming: the one just written.
+                Global.My.Settings.Save()
+                Dim file = IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories).OrderBy(AddressOf IO.File.GetLastWriteTimeUtc).Last()
+                ' As at a first run: no saved file, and no setting read yet.
+                IO.File.Delete(file)
+                Global.My.Settings.Reload()
+                Dim stopwatch = Opened(Forms.stopwatch)
+                stopwatch.KryptonButton5.PerformClick()
+                stopwatch.Close()
+                Dim countdown = Opened(Forms.countdown)
+                countdown.KryptonButton5.PerformClick()
+                countdown.Close()
+                Global.My.Settings.Save()
+                Dim saved = XDocument.Load(file)...<setting>.ToDictionary(Function(s) s.@name, Function(s) s.<value>.Single())
+                For Each setting As Configuration.SettingsProperty In Global.My.Settings.Properties
+                    Assert.True(saved(setting.Name).HasElements Or saved(setting.Name).Value.Trim() <> "", setting.Name & " is saved empty")
+                Next
+                Assert.Contains("Log 1 | 00:00:00.0", saved("logStopwatch").ToString())
+                Assert.Contains("Log 1 | 00:05:00.0", saved("logCountdown").ToString())
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub StartTimingAndShowLogAutomaticallyActWhenTheStopwatchOpens()
         Run(Sub()
                 Global.My.Settings.autoTime = True
