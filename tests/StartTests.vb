@@ -31,7 +31,7 @@ Public Class StartTests
                 If steps.Count = 0 And main IsNot Nothing Then
                     main.Location = New Drawing.Point(40, 30)
                     main.KryptonButton10.PerformClick()
-                    steps.Add("stopwatch closed: " & main.IsDisposed)
+                    steps.Add("stopwatch closed: " & main.IsDisposed & ", its tray icon shown: " & main.NotifyIcon1.Visible)
                 ElseIf steps.Count = 1 And other IsNot Nothing Then
                     steps.Add("countdown at " & other.Location.ToString())
                     other.KryptonButton10.PerformClick()
@@ -43,7 +43,7 @@ Public Class StartTests
                 Return False
             End Function)
         Assert.True(ended)
-        Assert.Equal({"stopwatch closed: True", "countdown at {X=40,Y=30}", "stopwatch at {X=40,Y=30}"}, steps)
+        Assert.Equal({"stopwatch closed: True, its tray icon shown: False", "countdown at {X=40,Y=30}", "stopwatch at {X=40,Y=30}"}, steps)
     End Sub
 End Class
 

@@ -40,6 +40,8 @@ Public Class countdown
         For Each Item In KryptonListBox1.Items()
             My.Settings.logCountdown.Add(Item)
         Next
+        NotifyIcon1.Visible = False
+        NotifyIcon1.Dispose()
     End Sub
 
     Private Sub countdown_Load(sender As Object, e As EventArgs) Handles MyBase.Load

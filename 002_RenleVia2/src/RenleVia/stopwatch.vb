@@ -82,6 +82,8 @@ Public Class stopwatch
         For Each i As Object In KryptonListBox1.Items
             My.Settings.logStopwatch.Add(i)
         Next
+        NotifyIcon1.Visible = False
+        NotifyIcon1.Dispose()
     End Sub
 
 #End Region
