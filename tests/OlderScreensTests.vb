@@ -27,6 +27,25 @@ Public Class OlderScreensTests
     End Sub
 
     <Fact>
+    Sub Form1SaveTimeAfterPauseSavesTheShownTimeAndASecondPauseKeepsIt()
+        Run(Sub()
+                Dim form = Opened(Forms.Form1)
+                form.KryptonButton1.PerformClick()
+                Pump(500)
+                form.KryptonButton3.PerformClick()
+                form.KryptonButton3.PerformClick()
+                Dim shown = Time(form.Label1)
+                form.KryptonButton4.PerformClick()
+                Assert.Equal(shown, -Global.My.Settings.saved)
+                For Each goOn As Button In {form.KryptonButton1, form.KryptonButton7}
+                    goOn.PerformClick()
+                    Pump(300)
+                    Assert.InRange(Time(form.Label1), shown + Seconds(0.1), shown + Seconds(0.8))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Form1StartAtLastTimeGoesOnFromTheSavedTimeAfterARestart()
         Run(Sub()
                 Dim form = Opened(Forms.Form1)
@@ -145,6 +164,36 @@ Public Class OlderScreensTests
                 Pump(800)
                 Assert.False(form.Timer1.Enabled)
                 Assert.InRange(Time(form.Label1), Seconds(0.3), Seconds(0.6))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub TimerLeavesEveryPauseOutByButtonAndMenu()
+        Run(Sub()
+                Dim form = Opened(Forms.timer)
+                form.KryptonButton1.PerformClick()
+                Pump(300)
+                For Each pause As Action In {Sub() form.KryptonButton3.PerformClick(), Sub() form.PauseTimingToolStripMenuItem.PerformClick()}
+                    PausesAndGoesOn(Function() Time(form.Label1), pause, Sub() form.KryptonButton1.PerformClick(), 1)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub TimerStartAtSelectedGoesOnFromTheEntryWhilePausedAndAfterAPause()
+        Run(Sub()
+                Dim form = Opened(Forms.timer)
+                form.KryptonListBox1.Items.Add("00:02:00")
+                form.KryptonListBox1.SelectedIndex = 0
+                form.KryptonButton1.PerformClick()
+                Pump(200)
+                form.KryptonButton3.PerformClick()
+                Pump(500)
+                For Each moment In {"while paused", "after a pause"}
+                    form.KryptonButton6.PerformClick()
+                    Pump(300)
+                    Assert.InRange(Time(form.Label1), TimeSpan.Parse("00:02:00.1"), TimeSpan.Parse("00:02:00.8"))
+                Next
             End Sub)
     End Sub
 

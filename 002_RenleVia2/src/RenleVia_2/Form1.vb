@@ -54,7 +54,6 @@ Public Class Form1
         ' Keeps the negative running total. The start button resets startTime, so timing continues
         ' from here.
         oldTime = elapsedTime
-        elapsedTime = none
         
     End Sub
 

@@ -62,7 +62,7 @@ Public Class timer
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
         Timer1.Stop()
-        start2 = Date.Now()
+        start2 = Date.Now() - elapsed2
         Timer2.Start()
         haspaused = "t"
     End Sub
@@ -112,7 +112,7 @@ Public Class timer
 
     Private Sub PauseTimingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseTimingToolStripMenuItem.Click
         Timer1.Stop()
-        start2 = Date.Now()
+        start2 = Date.Now() - elapsed2
         Timer2.Start()
         haspaused = "t"
     End Sub
@@ -162,9 +162,7 @@ Public Class timer
 
     Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton6.Click
         Timer2.Stop()
-        If haspaused = "f" Then
-            start = Date.Now - TimeSpan.Parse((KryptonListBox1.SelectedItem))
-        End If
+        start = Date.Now - TimeSpan.Parse((KryptonListBox1.SelectedItem)) - elapsed2
         Timer1.Start()
     End Sub
 
