@@ -112,7 +112,13 @@ Public Class OlderScreensTests
                 Pump(300)
                 Assert.Matches("^00:00:00:[3-9]\d\d$", form.Label2.Text)
                 Dim timesUp = Dismiss("RenleVia")
-                Pump(1500)
+                Dim folder = Environment.CurrentDirectory
+                Try
+                    Environment.CurrentDirectory = IO.Path.GetTempPath()
+                    Pump(1500)
+                Finally
+                    Environment.CurrentDirectory = folder
+                End Try
                 Assert.True(timesUp())
                 Assert.False(form.Timer2.Enabled)
 
@@ -134,12 +140,20 @@ Public Class OlderScreensTests
                    Assert.False(form.KryptonCheckBox1.Checked)
                    form.KryptonCheckBox1.Checked = True
                    form.Close()
-                   Assert.NotNull(Registry.LocalMachine.OpenSubKey(run).GetValue("ett"))
+                   Assert.True(IO.File.Exists(Registry.LocalMachine.OpenSubKey(run).GetValue("ett")))
                    form = Opened(Forms.Form1)
                    Assert.True(form.KryptonCheckBox1.Checked)
                    form.KryptonCheckBox1.Checked = False
                    form.Close()
                    Assert.Null(Registry.LocalMachine.OpenSubKey(run).GetValue("ett"))
+
+                   ' A Run key that can't be opened for writing gives a message as the form closes.
+                   Registry.LocalMachine.DeleteSubKeyTree(run)
+                   form = Opened(Forms.Form1)
+                   form.KryptonCheckBox1.Checked = True
+                   Dim refused = Dismiss("RenleVia")
+                   form.Close()
+                   Assert.True(refused())
                End Sub)
     End Sub
 
@@ -148,6 +162,9 @@ Public Class OlderScreensTests
         Run(Sub()
                 Global.My.Settings.alertName = "Tinkle"
                 Dim form = Opened(Forms.timer)
+                form.KryptonTextBox1.Text = "abc"
+                form.KryptonButton1.PerformClick()
+                Assert.False(form.Timer1.Enabled)
                 form.KryptonTextBox1.Text = "00:01:00"
                 form.KryptonButton1.PerformClick()
                 Pump(300)
@@ -158,8 +175,13 @@ Public Class OlderScreensTests
                 Assert.False(form.Timer1.Enabled)
 
                 form.KryptonTextBox1.Text = "00:00:00"
-                form.KryptonTextBox2.Text = "00:00:00.3"
+                form.KryptonTextBox2.Text = ""
                 form.KryptonCheckBox1.Checked = True
+                form.KryptonButton1.PerformClick()
+                Pump(300)
+                Assert.InRange(Time(form.Label1), Seconds(0.1), Seconds(0.8))
+                form.KryptonButton2.PerformClick()
+                form.KryptonTextBox2.Text = "00:00:00.3"
                 form.KryptonButton1.PerformClick()
                 Pump(800)
                 Assert.False(form.Timer1.Enabled)
@@ -168,12 +190,19 @@ Public Class OlderScreensTests
     End Sub
 
     <Fact>
-    Sub TimerLeavesEveryPauseOutByButtonAndMenu()
+    Sub TimerLeavesEveryPauseOutByButtonAndMenuAndAPauseOfNothingStartsFresh()
         Run(Sub()
                 Dim form = Opened(Forms.timer)
-                form.KryptonButton1.PerformClick()
-                Pump(300)
-                For Each pause As Action In {Sub() form.KryptonButton3.PerformClick(), Sub() form.PauseTimingToolStripMenuItem.PerformClick()}
+                Dim pauses As Action() = {Sub() form.KryptonButton3.PerformClick(), Sub() form.PauseTimingToolStripMenuItem.PerformClick()}
+                For Each pause In pauses
+                    ' With nothing running, after a reset, a pause leaves the next start a fresh one.
+                    form.KryptonButton2.PerformClick()
+                    pause()
+                    form.KryptonButton1.PerformClick()
+                    Pump(300)
+                    Assert.InRange(Time(form.Label1), Seconds(0.1), Seconds(0.8))
+                Next
+                For Each pause In pauses
                     PausesAndGoesOn(Function() Time(form.Label1), pause, Sub() form.KryptonButton1.PerformClick(), 1)
                 Next
             End Sub)
@@ -207,12 +236,19 @@ Public Class OlderScreensTests
                 Assert.True(form.Timer1.Enabled)
                 form.PauseTimingToolStripMenuItem.PerformClick()
                 Assert.False(form.Timer1.Enabled)
+                Pump(300)
                 form.LogTimeToolStripMenuItem.PerformClick()
                 Assert.Equal({form.Label1.Text}, form.KryptonListBox1.Items.Cast(Of String))
                 Assert.Equal(650, form.Width)
                 form.ShowLogToolStripMenuItem.PerformClick()
                 Assert.Equal(397, form.Width)
                 form.StartTimingToolStripMenuItem.PerformClick()
+                Pump(300)
+                ' Start while running goes on as it was.
+                Dim shown = Time(form.Label1)
+                form.StartTimingToolStripMenuItem.PerformClick()
+                Pump(100)
+                Assert.True(Time(form.Label1) > shown)
                 form.ResetTimingToolStripMenuItem.PerformClick()
                 Assert.False(form.Timer1.Enabled)
                 Assert.Equal("00:00:00.00000", form.Label1.Text)
@@ -223,6 +259,8 @@ Public Class OlderScreensTests
     Sub TimerLogAddsShowsStartsAtSelectedDeletesAndIsKept()
         Run(Sub()
                 Dim form = Opened(Forms.timer)
+                form.KryptonButton6.PerformClick()
+                Assert.False(form.Timer1.Enabled)
                 form.KryptonButton5.PerformClick()
                 Assert.Equal(650, form.Width)
                 form.KryptonButton4.PerformClick()

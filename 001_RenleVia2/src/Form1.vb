@@ -14,6 +14,7 @@ Public Class Form1
     End Sub
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        If Timer1.Enabled Then oldTime = elapsedTime
         startTime = Date.Now
         Timer1.Start()
     End Sub
@@ -35,7 +36,7 @@ Public Class Form1
         ' Only the shown text loses the minus sign, so ten seconds after Start displays 00:00:10.
         Label1.Text = Replace(elapsedTime.ToString, "-", "")
         ' Centres the label horizontally with integer division: (494 - 196) \ 2 = 149.
-        Label1.Location = New Point((Me.ClientSize.Width - Label1.Width) \ 2)
+        Label1.Location = New Point((Me.ClientSize.Width - Label1.Width) \ 2, 19)
         Me.Text = Label1.Text
 
     End Sub
@@ -43,7 +44,7 @@ Public Class Form1
 
         elapsedTime = startTime - Date.Now + oldTime
         Label1.Text = Replace(elapsedTime.ToString, "-", "")
-        Label1.Location = New Point((Me.ClientSize.Width - Label1.Width) \ 2)
+        Label1.Location = New Point((Me.ClientSize.Width - Label1.Width) \ 2, 19)
         Me.Text = Label1.Text
 
     End Sub
@@ -53,7 +54,6 @@ Public Class Form1
         Timer1.Stop()
         ' The next Start click adds this back through oldTime.
         oldTime = elapsedTime
-        elapsedTime = none
 
     End Sub
 
@@ -62,7 +62,7 @@ Public Class Form1
         elapsedTime = none
         Label1.Text = none.ToString
         oldTime = none
-        Label1.Location = New Point((Me.ClientSize.Width - Label1.Width) \ 2)
+        Label1.Location = New Point((Me.ClientSize.Width - Label1.Width) \ 2, 19)
     End Sub
 
     Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton6.Click

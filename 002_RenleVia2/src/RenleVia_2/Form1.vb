@@ -14,6 +14,7 @@ Public Class Form1
     Public alarmTimeC As DateTime
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        If Timer1.Enabled Then oldTime = elapsedTime
         startTime = Date.Now
         ' Timer1's interval is set to 1 ms in the designer, so the display refreshes as often as
         ' Windows timers allow.
@@ -110,7 +111,7 @@ Public Class Form1
             NotifyIcon1.ShowBalloonTip(15000, "CylaTo Timer - Time's up!", "Your specified countdown time has been reached.", ToolTipIcon.Warning)
             Dim myPlayer As       _
                        New System.Media.SoundPlayer()
-            myPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory + "\alarm.wav"
+            myPlayer.SoundLocation = My.Application.Info.DirectoryPath + "\alarm.wav"
             ' Loads sound.
             myPlayer.Load()
             ' Plays sound.
@@ -143,11 +144,13 @@ Public Class Form1
        
             If KryptonCheckBox1.Checked = True Then
                 Dim regKey As Microsoft.Win32.RegistryKey
-
-                regKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-                regKey.SetValue("ett", My.Computer.FileSystem.CurrentDirectory + "\CylaTo Timer.exe")
-                regKey.Close()
-
+                Try
+                    regKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                    regKey.SetValue("ett", Application.ExecutablePath)
+                    regKey.Close()
+                Catch ex As Exception
+                    MsgBox("error")
+                End Try
             Else
                 Dim regKey As Microsoft.Win32.RegistryKey
                 Try
@@ -168,6 +171,7 @@ Public Class Form1
             Dim checked As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", False)
             ' A missing Run key or missing "ett" value leaves the box unchecked.
             KryptonCheckBox1.Checked = checked IsNot Nothing AndAlso checked.GetValue("ett") IsNot Nothing
+            If checked IsNot Nothing Then checked.Close()
         Catch ex As Exception
 
             KryptonCheckBox1.Checked = False

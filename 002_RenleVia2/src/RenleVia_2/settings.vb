@@ -31,13 +31,12 @@ Public Class settings
         ' Matching is exact and case-sensitive, so these names must stay in step with the combo
         ' box items.
         If KryptonComboBox1.Text = "Horn" Then
-            player.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\horn.wav"
+            player.SoundLocation = My.Application.Info.DirectoryPath & "\horn.wav"
         ElseIf KryptonComboBox1.Text = "Morning" Then
-            player.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\morning.wav"
+            player.SoundLocation = My.Application.Info.DirectoryPath & "\morning.wav"
         ElseIf KryptonComboBox1.Text = "Tinkle" Then
-            player.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\tinkle.wav"
+            player.SoundLocation = My.Application.Info.DirectoryPath & "\tinkle.wav"
         End If
-        ' Paths are relative to the current directory, not necessarily the executable's folder.
         player.Load()
         player.Play()
 

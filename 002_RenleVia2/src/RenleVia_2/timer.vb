@@ -14,8 +14,10 @@ Public Class timer
             Timer2.Stop()
             If haspaused = "f" Then
                 ' A fresh start is shifted back by the typed time, so "00:05:00" makes the count
-                ' begin at five minutes. TimeSpan.Parse throws on text it cannot read.
-                start = Date.Now - TimeSpan.Parse((KryptonTextBox1.Text))
+                ' begin at five minutes. Text it cannot read starts nothing.
+                Dim startAt As TimeSpan
+                If Not TimeSpan.TryParse(KryptonTextBox1.Text, startAt) Then Exit Sub
+                start = Date.Now - startAt
             End If
             Timer1.Start()
         End If
@@ -27,30 +29,31 @@ Public Class timer
         ' 00:00:35.
         elapsed = Date.Now() - start - elapsed2
         If My.Settings.hideExtra = True Then
-            ' The cut position comes from the label's current text, so it only works while that
-            ' text has its dot in the same place. "00:01:23.4567890" becomes "00:01:23.4".
-            Label1.Text = elapsed.ToString().Substring(0, Label1.Text.IndexOf(".") + 2)
+            ' The cut keeps the tenths after the seconds' two digits, and the whole text on a whole
+            ' second. "00:01:23.4567890" becomes "00:01:23.4".
+            Label1.Text = Strings.Left(elapsed.ToString(), elapsed.ToString().LastIndexOf(":") + 5)
             ' Label1 is AutoSize, so its width follows the text and it is recentred on every tick.
             Label1.Left = (Me.ClientSize.Width / 2 - Label1.Width / 2)
-            Me.Text = elapsed.ToString().Substring(0, Label1.Text.IndexOf(".") + 2)
+            Me.Text = Strings.Left(elapsed.ToString(), elapsed.ToString().LastIndexOf(":") + 5)
         Else
             Label1.Text = elapsed.ToString
             Label1.Left = (Me.ClientSize.Width / 2 - Label1.Width / 2)
             Me.Text = Label1.Text
         End If
 
-        ' The target is parsed again on every tick. Timer1 stops on the first tick past it, so the
-        ' alert fires once.
-        If KryptonCheckBox1.Checked = True And elapsed > TimeSpan.Parse(KryptonTextBox2.Text) Then
+        ' The target is parsed again on every tick; text it cannot read gives no alert. Timer1
+        ' stops on the first tick past it, so the alert fires once.
+        Dim target As TimeSpan
+        If KryptonCheckBox1.Checked = True AndAlso TimeSpan.TryParse(KryptonTextBox2.Text, target) AndAlso elapsed > target Then
             Timer1.Stop()
             Dim beepSoundPlayer As New Media.SoundPlayer
             If My.Settings.alertName = "Horn" Then
-                ' Sound files are looked up relative to the process's current directory.
-                beepSoundPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\horn.wav"
+                ' Sound files are looked up in the program's folder.
+                beepSoundPlayer.SoundLocation = My.Application.Info.DirectoryPath & "\horn.wav"
             ElseIf My.Settings.alertName = "Morning" Then
-                beepSoundPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\morning.wav"
+                beepSoundPlayer.SoundLocation = My.Application.Info.DirectoryPath & "\morning.wav"
             ElseIf My.Settings.alertName = "Tinkle" Then
-                beepSoundPlayer.SoundLocation = My.Computer.FileSystem.CurrentDirectory & "\tinkle.wav"
+                beepSoundPlayer.SoundLocation = My.Application.Info.DirectoryPath & "\tinkle.wav"
             End If
             beepSoundPlayer.Load()
             beepSoundPlayer.Play()
@@ -61,6 +64,8 @@ Public Class timer
     End Sub
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
+        ' With nothing running there is no pause to record.
+        If Not Timer1.Enabled Then Exit Sub
         Timer1.Stop()
         start2 = Date.Now() - elapsed2
         Timer2.Start()
@@ -103,14 +108,19 @@ Public Class timer
     End Sub
 
     Private Sub StartTimingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartTimingToolStripMenuItem.Click
+        ' As the Start button, only from a zeroed display or from a pause.
+        If Not (Label1.Text = "00:00:00.00000" Or Label1.Text = "00:00:00.0" Or haspaused = "t") Then Exit Sub
         Timer2.Stop()
         If haspaused = "f" Then
-            start = Date.Now - TimeSpan.Parse((KryptonTextBox1.Text))
+            Dim startAt As TimeSpan
+            If Not TimeSpan.TryParse(KryptonTextBox1.Text, startAt) Then Exit Sub
+            start = Date.Now - startAt
         End If
         Timer1.Start()
     End Sub
 
     Private Sub PauseTimingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseTimingToolStripMenuItem.Click
+        If Not Timer1.Enabled Then Exit Sub
         Timer1.Stop()
         start2 = Date.Now() - elapsed2
         Timer2.Start()
@@ -161,6 +171,7 @@ Public Class timer
     End Sub
 
     Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton6.Click
+        If KryptonListBox1.SelectedItem Is Nothing Then Exit Sub
         Timer2.Stop()
         start = Date.Now - TimeSpan.Parse((KryptonListBox1.SelectedItem)) - elapsed2
         Timer1.Start()
