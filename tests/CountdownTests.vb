@@ -113,6 +113,9 @@ Public Class CountdownTests
                 form.StartAtSelectedToolStripMenuItem.PerformClick()
                 Pump(200)
                 Assert.InRange(Time(form), TimeSpan.Parse("00:00:59"), TimeSpan.FromMinutes(1))
+                form.KryptonButton2.PerformClick()
+                form.StartAtSelectedToolStripMenuItem.PerformClick()
+                Assert.Equal("Pause", form.KryptonButton9.Text)
             End Sub)
     End Sub
 

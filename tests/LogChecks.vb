@@ -35,8 +35,11 @@ Friend Module LogChecks
     End Sub
 
     ''' <summary>Renames "Log 1 | 00:00:05.0" through the dialog that the menu opens, typing Lap and
-    ''' leaving by OK, Enter, Cancel and Escape in turn; Cancel and Escape leave the entry.</summary>
+    ''' leaving by OK, Enter, Cancel and Escape in turn; Cancel and Escape leave the entry. With
+    ''' nothing selected the menu opens no dialog.</summary>
     Sub RenamesByOkOrEnterAndCancelOrEscapeLeaveIt(list As ListBox, rename As ToolStripMenuItem, dialog As Func(Of Form))
+        rename.PerformClick()
+        Assert.False(dialog().Visible)
         list.Items.Add("Log 1 | 00:00:05.0")
         Dim seen As New List(Of String)
         For Each way In {"Cancel", "Escape", "OK", "Enter"}

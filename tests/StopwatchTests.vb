@@ -81,11 +81,19 @@ Public Class StopwatchTests
                 form.KryptonTextBox2.Text = "0.3"
                 form.KryptonCheckBox1.Checked = True
                 form.KryptonButton9.PerformClick()
+                Pump(100)
+                form.KryptonButton9.PerformClick()
+                Pump(300)
+                form.KryptonButton9.PerformClick()
                 Pump(800)
                 Assert.True(form.hasAlerted)
                 Assert.False(form.Timer1.Enabled)
                 Assert.Equal("Start", form.KryptonButton9.Text)
                 Assert.InRange(Time(form), TimeSpan.FromSeconds(0.3), TimeSpan.FromSeconds(0.6))
+                ' Start then counts afresh, with no earlier pause left out.
+                form.KryptonButton9.PerformClick()
+                Pump(300)
+                Assert.InRange(Time(form), TimeSpan.FromSeconds(0.1), TimeSpan.FromSeconds(0.8))
 
                 Global.My.Settings.keepCounting = True
                 form.KryptonButton2.PerformClick()

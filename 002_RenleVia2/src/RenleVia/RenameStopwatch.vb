@@ -13,7 +13,7 @@ Public Class RenameStopwatch
     End Sub
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
-        Dim time As String = stopwatch.KryptonListBox1.SelectedItem.Split("| ")(1).ToString
+        Dim time As String = stopwatch.KryptonListBox1.SelectedItem.Split({"| "}, StringSplitOptions.None)(1).ToString
         stopwatch.KryptonListBox1.Items.Remove(stopwatch.KryptonListBox1.SelectedItem)
         stopwatch.KryptonListBox1.Items.Add(TextBox1.Text + " | " + time)
         Me.Close()

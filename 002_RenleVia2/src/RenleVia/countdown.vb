@@ -179,7 +179,7 @@ Public Class countdown
 
     Private Sub RenameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RenameToolStripMenuItem.Click
         'rename dialog
-        renameCountdown.Show()
+        If Not KryptonListBox1.SelectedItem = "" Then renameCountdown.Show()
     End Sub
 
     Private Sub StartAtSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartAtSelectedToolStripMenuItem.Click
@@ -198,6 +198,7 @@ Public Class countdown
                     elapsedPauseAddends = elapsedPause
                 End If
                 Timer1.Start()
+                KryptonButton9.Text = "Pause"
             End If
         End If
     End Sub
@@ -282,10 +283,10 @@ Public Class countdown
             If My.Settings.hideExtra = True Then
                 ' This keeps one digit after the point, so "00:04:59.8765432" shows as
                 ' "00:04:59.8".
-                Label1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.IndexOf(".") + 2)
+                Label1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5)
                 Label1.Left = 397 / 2 - (Label1.Width / 2)
-                Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.IndexOf(".") + 2)
-                NotifyIcon1.Text = elapsedTime.ToString.Substring(0, Label1.Text.IndexOf(".") + 2) & " - E-Tech Timer"
+                Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5)
+                NotifyIcon1.Text = elapsedTime.ToString.Substring(0, Label1.Text.LastIndexOf(":") + 5) & " - E-Tech Timer"
             Else
                 Label1.Text = elapsedTime.ToString
                 Label1.Left = 397 / 2 - (Label1.Width / 2)

@@ -16,7 +16,7 @@ Public Class renameCountdown
     End Sub
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
-        Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split("| ")
+        Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split({"| "}, StringSplitOptions.None)
         Dim time As String = item(1).ToString
         ' Removing and re-adding moves the renamed entry to the end of the list.
         countdown.KryptonListBox1.Items.Remove(countdown.KryptonListBox1.SelectedItem)
@@ -27,7 +27,7 @@ Public Class renameCountdown
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter repeats the OK button's steps, so keep the two in step.
-            Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split("| ")
+            Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split({"| "}, StringSplitOptions.None)
             Dim time As String = item(1).ToString
             countdown.KryptonListBox1.Items.Remove(countdown.KryptonListBox1.SelectedItem)
             countdown.KryptonListBox1.Items.Add(TextBox1.Text + " | " + time)

@@ -219,9 +219,10 @@ Public Class stopwatch
 
             reader = New System.IO.StreamReader(response.GetResponseStream())
             text = reader.ReadToEnd()
+            response.Close()
 
-            ' The response is compared as text, not as a version number.
-            If text > "5.0" Then
+            ' The response is compared as a version number, so "10.0" is newer than "5.0".
+            If New Version(text.Trim()) > New Version("5.0") Then
                 Dim result As DialogResult = MessageBox.Show("Version " + text + " is now available. Press OK to download the update.",
                                                              "New Version Available", MessageBoxButtons.OKCancel)
                 If result = DialogResult.OK Then
@@ -430,11 +431,12 @@ Public Class stopwatch
             ' in total; at 10:05:00 this gives 00:04:30.
             elapsedTime = Date.Now - startTime - elapsedPause
             If My.Settings.hideExtra = True Then
-                ' This keeps one decimal place, so "00:01:02.3456789" becomes "00:01:02.3".
-                Label1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.IndexOf(".") + 2)
+                ' This keeps one decimal place after the seconds, so "00:01:02.3456789" becomes
+                ' "00:01:02.3" and "1.00:01:02.3456789" "1.00:01:02.3".
+                Label1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5)
                 Label1.Left = 198.5 - (Label1.Width / 2)
                 Me.Text = Label1.Text
-                NotifyIcon1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.IndexOf(".") + 2) + " - E-Tech Timer"
+                NotifyIcon1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5) + " - E-Tech Timer"
             Else
                 Label1.Text = elapsedTime.ToString
                 Label1.Left = 198.5 - (Label1.Width / 2)
@@ -480,6 +482,9 @@ Public Class stopwatch
             ' startTime is backdated by the start value so the count begins there. Example: an
             ' input of 00:02:00 at 10:00:00 gives a startTime of 09:58:00.
             startTime = Date.Now - inputTime
+            ' A fresh count leaves out no earlier pause.
+            elapsedPause = Nothing
+            elapsedPauseAddends = Nothing
             Try
                 ' Starting beyond the alert time would fire the alert on the first tick, so the
                 ' alert is switched off instead.
