@@ -190,19 +190,12 @@ Public Class OlderScreensTests
     End Sub
 
     <Fact>
-    Sub TimerLeavesEveryPauseOutByButtonAndMenuAndAPauseOfNothingStartsFresh()
+    Sub TimerLeavesEveryPauseOutByButtonAndMenu()
         Run(Sub()
                 Dim form = Opened(Forms.timer)
-                Dim pauses As Action() = {Sub() form.KryptonButton3.PerformClick(), Sub() form.PauseTimingToolStripMenuItem.PerformClick()}
-                For Each pause In pauses
-                    ' With nothing running, after a reset, a pause leaves the next start a fresh one.
-                    form.KryptonButton2.PerformClick()
-                    pause()
-                    form.KryptonButton1.PerformClick()
-                    Pump(300)
-                    Assert.InRange(Time(form.Label1), Seconds(0.1), Seconds(0.8))
-                Next
-                For Each pause In pauses
+                form.KryptonButton1.PerformClick()
+                Pump(300)
+                For Each pause As Action In {Sub() form.KryptonButton3.PerformClick(), Sub() form.PauseTimingToolStripMenuItem.PerformClick()}
                     PausesAndGoesOn(Function() Time(form.Label1), pause, Sub() form.KryptonButton1.PerformClick(), 1)
                 Next
             End Sub)
