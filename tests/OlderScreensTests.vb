@@ -140,6 +140,7 @@ Public Class OlderScreensTests
                    Assert.False(form.KryptonCheckBox1.Checked)
                    form.KryptonCheckBox1.Checked = True
                    form.Close()
+                   Assert.False(form.NotifyIcon1.Visible)
                    Assert.True(IO.File.Exists(Registry.LocalMachine.OpenSubKey(run).GetValue("ett")))
                    form = Opened(Forms.Form1)
                    Assert.True(form.KryptonCheckBox1.Checked)
@@ -269,6 +270,7 @@ Public Class OlderScreensTests
                 form.KryptonButton7.PerformClick()
                 Assert.Equal({"00:02:00"}, form.KryptonListBox1.Items.Cast(Of String))
                 form.Close()
+                Assert.False(form.NotifyIcon1.Visible)
                 Global.My.Settings.Save()
                 Global.My.Settings.Reload()
                 Assert.Equal({"00:02:00"}, Opened(Forms.timer).KryptonListBox1.Items.Cast(Of String))

@@ -162,7 +162,8 @@ Public Class Form1
                     MsgBox("error")
                 End Try
             End If
-
+        NotifyIcon1.Visible = False
+        NotifyIcon1.Dispose()
 
     End Sub
 

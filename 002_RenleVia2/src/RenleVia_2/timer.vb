@@ -157,6 +157,8 @@ Public Class timer
         For Each item In KryptonListBox1.Items
             My.Settings.log.Add(item)
         Next
+        NotifyIcon1.Visible = False
+        NotifyIcon1.Dispose()
     End Sub
 
     Private Sub Stopwatch_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
