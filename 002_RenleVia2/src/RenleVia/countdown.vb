@@ -285,8 +285,8 @@ Public Class countdown
                 ' "00:04:59.8".
                 Label1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5)
                 Label1.Left = 397 / 2 - (Label1.Width / 2)
-                Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5)
-                NotifyIcon1.Text = elapsedTime.ToString.Substring(0, Label1.Text.LastIndexOf(":") + 5) & " - E-Tech Timer"
+                Text = Label1.Text
+                NotifyIcon1.Text = Label1.Text & " - E-Tech Timer"
             Else
                 Label1.Text = elapsedTime.ToString
                 Label1.Left = 397 / 2 - (Label1.Width / 2)

@@ -436,7 +436,7 @@ Public Class stopwatch
                 Label1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5)
                 Label1.Left = 198.5 - (Label1.Width / 2)
                 Me.Text = Label1.Text
-                NotifyIcon1.Text = elapsedTime.ToString.Substring(0, elapsedTime.ToString.LastIndexOf(":") + 5) + " - E-Tech Timer"
+                NotifyIcon1.Text = Label1.Text + " - E-Tech Timer"
             Else
                 Label1.Text = elapsedTime.ToString
                 Label1.Left = 198.5 - (Label1.Width / 2)

@@ -7,7 +7,7 @@ Public Class timer
     Public elapsed2 As TimeSpan
 
 
-    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click, StartTimingToolStripMenuItem.Click
         ' Starting is only allowed from a zeroed display (either format) or from a pause, so
         ' pressing Start while running does not reset the start point.
         If Label1.Text = "00:00:00.00000" Or Label1.Text = "00:00:00.0" Or haspaused = "t" Then
@@ -34,7 +34,7 @@ Public Class timer
             Label1.Text = Strings.Left(elapsed.ToString(), elapsed.ToString().LastIndexOf(":") + 5)
             ' Label1 is AutoSize, so its width follows the text and it is recentred on every tick.
             Label1.Left = (Me.ClientSize.Width / 2 - Label1.Width / 2)
-            Me.Text = Strings.Left(elapsed.ToString(), elapsed.ToString().LastIndexOf(":") + 5)
+            Me.Text = Label1.Text
         Else
             Label1.Text = elapsed.ToString
             Label1.Left = (Me.ClientSize.Width / 2 - Label1.Width / 2)
@@ -63,7 +63,7 @@ Public Class timer
         haspaused = "f"
     End Sub
 
-    Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
+    Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click, PauseTimingToolStripMenuItem.Click
         ' With nothing running there is no pause to record.
         If Not Timer1.Enabled Then Exit Sub
         Timer1.Stop()
@@ -105,26 +105,6 @@ Public Class timer
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Me.Focus()
-    End Sub
-
-    Private Sub StartTimingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartTimingToolStripMenuItem.Click
-        ' As the Start button, only from a zeroed display or from a pause.
-        If Not (Label1.Text = "00:00:00.00000" Or Label1.Text = "00:00:00.0" Or haspaused = "t") Then Exit Sub
-        Timer2.Stop()
-        If haspaused = "f" Then
-            Dim startAt As TimeSpan
-            If Not TimeSpan.TryParse(KryptonTextBox1.Text, startAt) Then Exit Sub
-            start = Date.Now - startAt
-        End If
-        Timer1.Start()
-    End Sub
-
-    Private Sub PauseTimingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseTimingToolStripMenuItem.Click
-        If Not Timer1.Enabled Then Exit Sub
-        Timer1.Stop()
-        start2 = Date.Now() - elapsed2
-        Timer2.Start()
-        haspaused = "t"
     End Sub
 
     Private Sub ResetTimingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetTimingToolStripMenuItem.Click
