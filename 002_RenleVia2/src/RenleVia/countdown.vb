@@ -228,11 +228,11 @@ Public Class countdown
     End Sub
 
     Private Sub KryptonButton9_Click_1(sender As Object, e As EventArgs) Handles KryptonButton9.Click
-        Dim myTimeSpan As String
+        Dim countDownText As String
         ' The button caption doubles as the timer state: "Start", "Pause" or "Resume".
         If KryptonButton9.Text = "Start" Then
             hasBeenPaused = False
-            Dim attempt As String
+            Dim part As String
             ' Group 2 is hours, group 4 is minutes and group 5 is seconds with an optional
             ' fraction. The lookahead counts the first part as hours only when another colon
             ' follows, so "5:30" is 5 minutes 30 seconds.
@@ -243,20 +243,20 @@ Public Class countdown
                 ' "00:5:30". Text that doesn't match leaves no match, and timeMatch(0) then throws
                 ' into the Catch below. Seconds above 59 also throw, from TimeSpan.Parse.
                 For Each j In {2, 4, 5}
-                    attempt = timeMatch(0).Groups(j).Value
+                    part = timeMatch(0).Groups(j).Value
                     If Not j = 5 Then
-                        If attempt = "" Then
-                            attempt = "00"
+                        If part = "" Then
+                            part = "00"
                         End If
-                        attempt += ":"
+                        part += ":"
                     Else
-                        If attempt = "" Then
-                            attempt = "00.0"
+                        If part = "" Then
+                            part = "00.0"
                         End If
                     End If
-                    myTimeSpan += attempt
+                    countDownText += part
                 Next
-                countDownFrom = TimeSpan.Parse(myTimeSpan)
+                countDownFrom = TimeSpan.Parse(countDownText)
                 start()
             Catch ex As Exception
                 Dim result As DialogResult = MessageBox.Show("Check that 'Count down from' is in an acceptable format." & vbCrLf & "Press OK to see acceptable formats.", "Invalid Format", MessageBoxButtons.OKCancel)

@@ -94,18 +94,18 @@ Public Class settings
     End Sub
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
-        Dim WithEventsPlayer As New System.Media.SoundPlayer
+        Dim player As New System.Media.SoundPlayer
         ' These names must match the items in KryptonComboBox1 exactly, or no stream is assigned.
         If KryptonComboBox1.Text = "Horn" Then
-            WithEventsPlayer.Stream = My.Resources.horn
+            player.Stream = My.Resources.horn
         ElseIf KryptonComboBox1.Text = "Morning" Then
-            WithEventsPlayer.Stream = My.Resources.morning
+            player.Stream = My.Resources.morning
         ElseIf KryptonComboBox1.Text = "Tinkle" Then
-            WithEventsPlayer.Stream = My.Resources.tinkle
+            player.Stream = My.Resources.tinkle
         End If
 
-        WithEventsPlayer.Load()
-        WithEventsPlayer.Play()
+        player.Load()
+        player.Play()
     End Sub
 
     ''' <summary>

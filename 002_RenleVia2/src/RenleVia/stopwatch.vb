@@ -76,7 +76,7 @@ Public Class stopwatch
 
 #Region "Form Closing"
 
-    Private Sub timer_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub stopwatch_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' The saved list is rebuilt from the list box, so deleted entries are not kept.
         My.Settings.logStopwatch.Clear()
         For Each i As Object In KryptonListBox1.Items
@@ -90,7 +90,7 @@ Public Class stopwatch
 
 #Region "Autostart"
 
-    Private Sub timer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub stopwatch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If My.Settings.autoTime Then
             start(TimeSpan.Parse("00:00:00.0"))
         End If
@@ -341,19 +341,19 @@ Public Class stopwatch
 
     Private Sub KryptonButton9_Click_1(sender As Object, e As EventArgs) Handles KryptonButton9.Click
         If KryptonButton9.Text = "Start" Or KryptonButton9.Text = "Resume" Then
-            Dim h1MatchStartAt As System.Text.RegularExpressions.MatchCollection
-            Dim h1MatchAlertAt As System.Text.RegularExpressions.MatchCollection
+            Dim startAtMatches As System.Text.RegularExpressions.MatchCollection
+            Dim alertAtMatches As System.Text.RegularExpressions.MatchCollection
             Dim rx As System.Text.RegularExpressions.Regex
             ' Group 2 is hours, group 4 minutes and group 5 seconds with an optional fraction. The
             ' lookahead lets the first field count as hours only when another colon follows, so
             ' "5:30" becomes minutes 5, seconds 30. An empty box matches with every group empty.
             rx = New System.Text.RegularExpressions.Regex("^((\d?\d)?\:(?=\d*\:))?((\d?\d)?\:)?(\d?\d(\.\d*)?)?$")
-            h1MatchStartAt = rx.Matches(KryptonTextBox1.Text)
+            startAtMatches = rx.Matches(KryptonTextBox1.Text)
 
             Dim index As Integer
             Dim currentGroupIndex() As Integer = {2, 4, 5} ' these are the group indexes we'll pay attention to
             Dim tempElement As String
-            Dim timerFormat As String
+            Dim alertAt As String
             Dim startAt As String
 
             ' Text that does not match the pattern leaves the match collection empty, so indexing
@@ -363,7 +363,7 @@ Public Class stopwatch
                 For index = 0 To currentGroupIndex.Length - 1
 
                     ' get the next group whose value we're interested in
-                    tempElement = h1MatchStartAt(0).Groups(currentGroupIndex(index)).Value
+                    tempElement = startAtMatches(0).Groups(currentGroupIndex(index)).Value
 
                     ' if necessary, add punctuation
                     If currentGroupIndex(index) <> 5 Then
@@ -384,7 +384,7 @@ Public Class stopwatch
                 Next
 
                 rx = New System.Text.RegularExpressions.Regex("^((\d?\d)?\:(?=\d*\:))?((\d?\d)?\:)?(\d?\d(\.\d*)?)?$")
-                h1MatchAlertAt = rx.Matches(KryptonTextBox2.Text)
+                alertAtMatches = rx.Matches(KryptonTextBox2.Text)
 
                 currentGroupIndex = {2, 4, 5} ' these are the group indexes we'll pay attention to
 
@@ -392,7 +392,7 @@ Public Class stopwatch
                 For index = 0 To currentGroupIndex.Length - 1
 
                     ' get the next group whose value we're interested in
-                    tempElement = h1MatchAlertAt(0).Groups(currentGroupIndex(index)).Value
+                    tempElement = alertAtMatches(0).Groups(currentGroupIndex(index)).Value
 
                     ' if necessary, add punctuation
                     If currentGroupIndex(index) <> 5 Then
@@ -405,13 +405,13 @@ Public Class stopwatch
                             tempElement = "00.0"
                         End If
                     End If
-                    timerFormat += tempElement
+                    alertAt += tempElement
                 Next
 
 
                 ' The alert time is parsed before start() runs, because start() compares the start
                 ' value with alertTime.
-                alertTime = TimeSpan.Parse(timerFormat)
+                alertTime = TimeSpan.Parse(alertAt)
                 Call start(TimeSpan.Parse(startAt))
             Catch ex As Exception
                 Dim result As DialogResult = MessageBox.Show("Check that 'Start At' and 'Alert At' are in acceptable formats." + vbCrLf + "Press OK to see acceptable formats.", "Invalid Format", MessageBoxButtons.OKCancel)
@@ -545,23 +545,23 @@ Public Class stopwatch
 
     Private Sub KryptonTextBox2_TextChanged(sender As Object, e As EventArgs) Handles KryptonTextBox2.TextChanged
 
-        Dim h1MatchAlertAt As System.Text.RegularExpressions.MatchCollection
+        Dim alertAtMatches As System.Text.RegularExpressions.MatchCollection
         Dim rx As System.Text.RegularExpressions.Regex
         rx = New System.Text.RegularExpressions.Regex("^((\d?\d)?\:(?=\d*\:))?((\d?\d)?\:)?(\d?\d(\.\d*)?)?$")
-        h1MatchAlertAt = rx.Matches(KryptonTextBox2.Text)
+        alertAtMatches = rx.Matches(KryptonTextBox2.Text)
 
 
         Dim index As Integer
         Dim currentGroupIndex() As Integer = {2, 4, 5} ' these are the group indexes we'll pay attention to
         Dim tempElement As String
-        Dim timerFormat As String
+        Dim alertAt As String
         Try
 
             ' get a match for each required group
             For index = 0 To currentGroupIndex.Length - 1
 
                 ' get the next group whose value we're interested in
-                tempElement = h1MatchAlertAt(0).Groups(currentGroupIndex(index)).Value
+                tempElement = alertAtMatches(0).Groups(currentGroupIndex(index)).Value
 
                 ' if necessary, add punctuation
                 If currentGroupIndex(index) <> 5 Then
@@ -574,13 +574,13 @@ Public Class stopwatch
                         tempElement = "00.0"
                     End If
                 End If
-                timerFormat += tempElement
+                alertAt += tempElement
             Next
 
             ' alertTime is updated only while the stopwatch is stopped and the value is not zero.
             ' Typing during a run, or clearing the box, keeps the current alert time.
-            If Not Timer1.Enabled And Not TimeSpan.Parse(timerFormat) = TimeSpan.Zero Then
-                alertTime = TimeSpan.Parse(timerFormat)
+            If Not Timer1.Enabled And Not TimeSpan.Parse(alertAt) = TimeSpan.Zero Then
+                alertTime = TimeSpan.Parse(alertAt)
             End If
         Catch ex As Exception
         End Try

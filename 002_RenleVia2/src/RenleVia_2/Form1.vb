@@ -169,10 +169,10 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim checked As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", False)
+            Dim runKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", False)
             ' A missing Run key or missing "ett" value leaves the box unchecked.
-            KryptonCheckBox1.Checked = checked IsNot Nothing AndAlso checked.GetValue("ett") IsNot Nothing
-            If checked IsNot Nothing Then checked.Close()
+            KryptonCheckBox1.Checked = runKey IsNot Nothing AndAlso runKey.GetValue("ett") IsNot Nothing
+            If runKey IsNot Nothing Then runKey.Close()
         Catch ex As Exception
 
             KryptonCheckBox1.Checked = False

@@ -3,8 +3,8 @@ Public Class timer
     Public start As Date
     Public elapsed As TimeSpan
     Public haspaused As String = "f"
-    Public start2 As Date
-    Public elapsed2 As TimeSpan
+    Public startPause As Date
+    Public elapsedPause As TimeSpan
 
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click, StartTimingToolStripMenuItem.Click
@@ -27,7 +27,7 @@ Public Class timer
         ' Time spent paused is subtracted so the count resumes where it stopped. For example,
         ' started at 10:00:00 and paused from 10:00:30 to 10:00:50, at 10:00:55 this gives
         ' 00:00:35.
-        elapsed = Date.Now() - start - elapsed2
+        elapsed = Date.Now() - start - elapsedPause
         If My.Settings.hideExtra = True Then
             ' The cut keeps the tenths after the seconds' two digits, and the whole text on a whole
             ' second. "00:01:23.4567890" becomes "00:01:23.4".
@@ -67,13 +67,13 @@ Public Class timer
         ' With nothing running there is no pause to record.
         If Not Timer1.Enabled Then Exit Sub
         Timer1.Stop()
-        start2 = Date.Now() - elapsed2
+        startPause = Date.Now() - elapsedPause
         Timer2.Start()
         haspaused = "t"
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        elapsed2 = Date.Now() - start2
+        elapsedPause = Date.Now() - startPause
     End Sub
 
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
@@ -82,7 +82,7 @@ Public Class timer
         ' Nothing gives a zero TimeSpan. The start point is set again on the next start because
         ' haspaused is "f".
         elapsed = Nothing
-        elapsed2 = Nothing
+        elapsedPause = Nothing
         Label1.Text = "00:00:00.00000"
         haspaused = "f"
         If My.Settings.hideExtra = True Then
@@ -111,7 +111,7 @@ Public Class timer
         Timer1.Stop()
         Timer2.Stop()
         elapsed = Nothing
-        elapsed2 = Nothing
+        elapsedPause = Nothing
         Label1.Text = "00:00:00.00000"
         haspaused = "f"
     End Sub
@@ -132,7 +132,7 @@ Public Class timer
     ''' <summary>
     ''' The saved log is replaced as a whole by the list contents.
     ''' </summary>
-    Private Sub Form3_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub timer_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.log.Clear()
         For Each item In KryptonListBox1.Items
             My.Settings.log.Add(item)
@@ -141,11 +141,11 @@ Public Class timer
         NotifyIcon1.Dispose()
     End Sub
 
-    Private Sub Stopwatch_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
+    Private Sub timer_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
 
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub timer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim line As String
         For Each line In My.Settings.log
             KryptonListBox1.Items.Add(line)
@@ -155,7 +155,7 @@ Public Class timer
     Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton6.Click
         If KryptonListBox1.SelectedItem Is Nothing Then Exit Sub
         Timer2.Stop()
-        start = Date.Now - TimeSpan.Parse((KryptonListBox1.SelectedItem)) - elapsed2
+        start = Date.Now - TimeSpan.Parse((KryptonListBox1.SelectedItem)) - elapsedPause
         Timer1.Start()
     End Sub
 
