@@ -98,7 +98,7 @@ Public Class countdown
         If Not KryptonListBox1.SelectedItem = "" Then
             reset()
             ' This relies on the "Log N | time" text built by KryptonButton5_Click.
-            Dim tempStr As String = KryptonListBox1.SelectedItem.Split("| ")(1).ToString
+            Dim tempStr As String = KryptonListBox1.SelectedItem.Split("| ")(1)
             KryptonTextBox1.Text = tempStr
             countDownFrom = TimeSpan.Parse(tempStr)
             startTime = DateTime.Now
@@ -184,7 +184,7 @@ Public Class countdown
 
     Private Sub StartAtSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartAtSelectedToolStripMenuItem.Click
         If Not KryptonListBox1.SelectedItem = "" Then
-            Dim tempStr As String = KryptonListBox1.SelectedItem.Split("| ")(1).ToString
+            Dim tempStr As String = KryptonListBox1.SelectedItem.Split("| ")(1)
             KryptonTextBox1.Text = tempStr
             countDownFrom = TimeSpan.Parse(tempStr)
 

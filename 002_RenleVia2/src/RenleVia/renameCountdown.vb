@@ -5,7 +5,7 @@ Public Class renameCountdown
         ' Reads the entry selected in the countdown form's list, so an entry must be selected
         ' before this dialog opens.
         Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split("|")
-        Dim name As String = item(0).ToString
+        Dim name As String = item(0)
         ' Drops the last character of the name part, the space before the separator; an empty name
         ' part throws here.
         TextBox1.Text = name.Substring(0, name.Length - 1)
@@ -17,7 +17,7 @@ Public Class renameCountdown
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
         Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split({"| "}, StringSplitOptions.None)
-        Dim time As String = item(1).ToString
+        Dim time As String = item(1)
         ' Removing and re-adding moves the renamed entry to the end of the list.
         countdown.KryptonListBox1.Items.Remove(countdown.KryptonListBox1.SelectedItem)
         countdown.KryptonListBox1.Items.Add(TextBox1.Text + " | " + time)
@@ -28,7 +28,7 @@ Public Class renameCountdown
         If e.KeyCode = Keys.Enter Then
             ' Enter repeats the OK button's steps, so keep the two in step.
             Dim item As String() = countdown.KryptonListBox1.SelectedItem.Split({"| "}, StringSplitOptions.None)
-            Dim time As String = item(1).ToString
+            Dim time As String = item(1)
             countdown.KryptonListBox1.Items.Remove(countdown.KryptonListBox1.SelectedItem)
             countdown.KryptonListBox1.Items.Add(TextBox1.Text + " | " + time)
             Me.Close()

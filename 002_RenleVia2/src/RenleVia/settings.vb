@@ -46,21 +46,21 @@ Public Class settings
             ' digits. Left is set after Text so the new width is used to recentre the label.
             If stopwatch.Label1.Text = "00:00:00.00000" Or stopwatch.Timer1.Enabled = False Then
                 stopwatch.Label1.Text = "00:00:00.00"
-                stopwatch.Label1.Left = CInt(198.5 - (stopwatch.Label1.Width / 2))
+                stopwatch.Label1.Left = 198.5 - (stopwatch.Label1.Width / 2)
             End If
             If countdown.Label1.Text = "00:00:00.00000" Or countdown.Timer1.Enabled = False Then
                 countdown.Label1.Text = "00:00:00.00"
-                countdown.Label1.Left = CInt(198.5 - (countdown.Label1.Width / 2))
+                countdown.Label1.Left = 198.5 - (countdown.Label1.Width / 2)
             End If
         Else
             My.Settings.hideExtra = False
             If stopwatch.Label1.Text = "00:00:00.00" Or stopwatch.Timer1.Enabled = False Then
                 stopwatch.Label1.Text = "00:00:00.00000"
-                stopwatch.Label1.Left = CInt(198.5 - (stopwatch.Label1.Width / 2))
+                stopwatch.Label1.Left = 198.5 - (stopwatch.Label1.Width / 2)
             End If
             If countdown.Label1.Text = "00:00:00.00" Or countdown.Timer1.Enabled = False Then
                 countdown.Label1.Text = "00:00:00.00000"
-                countdown.Label1.Left = CInt(198.5 - (countdown.Label1.Width / 2))
+                countdown.Label1.Left = 198.5 - (countdown.Label1.Width / 2)
             End If
         End If
         If Not My.Settings.alertName = KryptonComboBox1.Text Then

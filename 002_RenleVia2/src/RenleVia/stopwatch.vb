@@ -92,7 +92,7 @@ Public Class stopwatch
 
     Private Sub stopwatch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If My.Settings.autoTime Then
-            start(TimeSpan.Parse("00:00:00.0"))
+            start(TimeSpan.Zero)
         End If
     End Sub
 
@@ -108,7 +108,7 @@ Public Class stopwatch
             ' reset() clears hasBeenPaused and the pause totals, so start() treats the entry as a
             ' new starting point.
             Call reset()
-            start(TimeSpan.Parse(split(1).ToString))
+            start(TimeSpan.Parse(split(1)))
         End If
     End Sub
 
@@ -271,7 +271,7 @@ Public Class stopwatch
     End Sub
 
     Private Sub StartTimingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartTimingToolStripMenuItem.Click
-        Call start(TimeSpan.Parse("00:00:00.0"))
+        Call start(TimeSpan.Zero)
     End Sub
 
     Private Sub PauseTimingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PauseTimingToolStripMenuItem.Click
@@ -310,7 +310,7 @@ Public Class stopwatch
         Else
             Dim split() As String = KryptonListBox1.SelectedItem.Split("| ")
             Call reset()
-            start(TimeSpan.Parse(split(1).ToString))
+            start(TimeSpan.Parse(split(1)))
         End If
     End Sub
 

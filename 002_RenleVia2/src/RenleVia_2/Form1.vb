@@ -73,7 +73,7 @@ Public Class Form1
     Private Sub KryptonButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click
         ' The saved value keeps its minus sign, so it adds onto the running total the same way as
         ' a pause.
-        oldTime = TimeSpan.Parse(My.Settings.saved.ToString)
+        oldTime = My.Settings.saved
         startTime = Date.Now
         paused = "t"
         Timer1.Enabled = True

@@ -155,7 +155,7 @@ Public Class timer
     Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton6.Click
         If KryptonListBox1.SelectedItem Is Nothing Then Exit Sub
         Timer2.Stop()
-        start = Date.Now - TimeSpan.Parse((KryptonListBox1.SelectedItem)) - elapsedPause
+        start = Date.Now - TimeSpan.Parse(KryptonListBox1.SelectedItem) - elapsedPause
         Timer1.Start()
     End Sub
 
