@@ -291,7 +291,7 @@ Public Class countdown
                 Label1.Text = elapsedTime.ToString
                 Label1.Left = 397 / 2 - (Label1.Width / 2)
                 Text = Label1.Text
-                NotifyIcon1.Text = elapsedTime.ToString & " - E-Tech Timer"
+                NotifyIcon1.Text = Label1.Text & " - E-Tech Timer"
             End If
             ' Zero is detected in the last tenth of a second before it, in either display. With
             ' keepCounting set, Timer1 keeps running past zero.

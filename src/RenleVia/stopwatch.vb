@@ -441,7 +441,7 @@ Public Class stopwatch
                 Label1.Text = elapsedTime.ToString
                 Label1.Left = 198.5 - (Label1.Width / 2)
                 Me.Text = Label1.Text
-                NotifyIcon1.Text = elapsedTime.ToString + " - E-Tech Timer"
+                NotifyIcon1.Text = Label1.Text + " - E-Tech Timer"
             End If
             ' hasAlerted makes the alert fire once per run. Only reset() clears it.
             If KryptonCheckBox1.Checked = True And elapsedTime > alertTime And hasAlerted = False Then
